@@ -39,12 +39,12 @@ Public Class Form1Tests
     <Fact>
     Public Sub ClearEmptiesEveryBox()
         Using f = ShownForm()
-            f.TextBox1.Text = "c"
-            f.TextBox2.Text = "ab"
-            f.TBprefix.Text = "2026"
-            f.Button2.PerformClick()
+            Dim boxes = {f.TextBox1, f.TextBox2, f.TextBox3, f.TBprefix, f.TBsufix}
+            For Each box In boxes
+                box.Text = "filled"
+            Next
             f.Button1.PerformClick()
-            For Each box In {f.TextBox1, f.TextBox2, f.TextBox3, f.TBprefix, f.TBsufix}
+            For Each box In boxes
                 Assert.Equal("", box.Text)
             Next
         End Using
