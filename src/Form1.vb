@@ -3,7 +3,7 @@ Public Class Form1
 
         ' chose SHA-1 as a starter for Hash
         Dim SHA1CryPro As New System.Security.Cryptography.SHA1Managed
-        Dim StrText As New System.Text.ASCIIEncoding
+        Dim StrText As New System.Text.UTF8Encoding
         ' converts text to numbers in a Byte Array
         Dim Converted() As Byte = SHA1CryPro.ComputeHash(StrText.GetBytes(Txt))
         ' Builds a string from packets of 4 bits

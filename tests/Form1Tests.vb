@@ -33,6 +33,13 @@ Public Class Form1Tests
             f.RadioButton3.Checked = True
             f.Button2.PerformClick()
             Assert.Equal("2026" & "6C9CD0D89D" & ".H0k", f.TextBox3.Text)
+
+            ' an accented letter is hashed as its UTF-8 bytes, not as the "?" that stands for any of them
+            f.RadioButton1.Checked = True
+            f.TextBox1.Text = "caf" & ChrW(&HE9)
+            f.TBprefix.Text = ""
+            f.Button2.PerformClick()
+            Assert.Equal("EB0B880E6BEA4E6BAFFE43496588A61530C9FCB9" & ".H0k", f.TextBox3.Text)
         End Using
     End Sub
 
