@@ -3,9 +3,9 @@ Public Class Form1
 
         ' chose SHA-1 as a starter for Hash
         Dim SHA1CryPro As New System.Security.Cryptography.SHA1Managed
-        Dim StrText As New System.Text.UTF8Encoding
+        Dim UTF8 As New System.Text.UTF8Encoding
         ' converts text to numbers in a Byte Array
-        Dim Converted() As Byte = SHA1CryPro.ComputeHash(StrText.GetBytes(Txt))
+        Dim Converted() As Byte = SHA1CryPro.ComputeHash(UTF8.GetBytes(Txt))
         ' Builds a string from packets of 4 bits
         ' each Byte (8 bits) in Byte Array represents 2 Hex chars (4 bits each)
         Dim SB As New System.Text.StringBuilder(Converted.Length * 2)
